@@ -171,7 +171,9 @@ Public Class Form1
             ' An aborted run gets no closing brace, and its file is deleted below.
             If Not AbortFlag Then
                 Try
-                    TargetFile.Write("};" + vbCrLf)
+                    ' Writes the pixels of a last line shorter than 16, then the closing brace.
+                    If s <> "" Then s = s + vbCrLf
+                    TargetFile.Write(s + "};" + vbCrLf)
                 Catch
                     MessageBox.Show("Error writing file")
                 End Try
