@@ -21,7 +21,13 @@ Public Class Form1
     Private Sub btOpen_Click(sender As System.Object, e As System.EventArgs) Handles btOpen.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             FileName = OpenFileDialog1.FileName
-            pbMain.Load(FileName)
+            Try
+                pbMain.Load(FileName)
+            Catch
+                ' A file that is not a picture leaves the last picture and its fields as they were.
+                MessageBox.Show("Error opening file")
+                Exit Sub
+            End Try
             ' Larger images are shrunk to fit the 320 x 320 box, and smaller ones are shown
             ' centered at their own size.
             If (pbMain.Image.Height > 320) Or (pbMain.Image.Width > 320) Then
@@ -98,20 +104,21 @@ Public Class Form1
 
             System.Runtime.InteropServices.Marshal.Copy(ptr, rgbValues, 0, bytes)
 
-            ' Delete file if exists
-            If File.Exists(FileName) Then
-                File.Delete(FileName)
-            End If
-
-            ' Open file
+            ' Delete file if exists, and open file
             Try
+                If File.Exists(FileName) Then
+                    File.Delete(FileName)
+                End If
                 ' The writer appends, but the file was deleted just before, so it starts empty.
                 TargetFile = New StreamWriter(FileName, True)
             Catch
+                ' Nothing is written, and a file that could not be replaced is left as it was.
                 MessageBox.Show("Error opening file")
+                TargetFile = Nothing
+                AbortFlag = True
             End Try
             Try
-                TargetFile.Write(Comments)
+                If Not AbortFlag Then TargetFile.Write(Comments)
             Catch
                 MessageBox.Show("Error writing file")
             End Try
@@ -187,8 +194,8 @@ Public Class Form1
             lbProgress.Visible = False
 
             bmp.Dispose()
-            TargetFile.Close()
-            If AbortFlag Then
+            If TargetFile IsNot Nothing Then TargetFile.Close()
+            If AbortFlag And TargetFile IsNot Nothing Then
                 If File.Exists(FileName) Then
                     File.Delete(FileName)
                 End If
@@ -207,10 +214,17 @@ Public Class Form1
         dSaveRaw.FileName = BaseFileName + ".raw"
         If dSaveRaw.ShowDialog = Windows.Forms.DialogResult.OK Then
             btAbort.Visible = True
-            If File.Exists(dSaveRaw.FileName) Then
-                File.Delete(dSaveRaw.FileName)
-            End If
-            FileOpen(TargetFile, dSaveRaw.FileName, OpenMode.Output)
+            Try
+                If File.Exists(dSaveRaw.FileName) Then
+                    File.Delete(dSaveRaw.FileName)
+                End If
+                FileOpen(TargetFile, dSaveRaw.FileName, OpenMode.Output)
+            Catch
+                ' Nothing is written, and a file that could not be replaced is left as it was.
+                MessageBox.Show("Error opening file")
+                btAbort.Visible = False
+                Exit Sub
+            End Try
 
             ' Set up progress bar
             pbProgress.Value = 0
@@ -274,7 +288,8 @@ Public Class Form1
                 File.Delete(dSaveRaw.FileName)
             End If
         End If
-        ' Cleared on every path, including a cancelled dialog, so the next save starts unaborted.
+        ' Cleared after every save and a cancelled dialog, so the next save starts unaborted; a
+        ' file that could not be opened returns earlier, before Abort can be clicked.
         AbortFlag = False
     End Sub
 

@@ -29,21 +29,23 @@ Public Class Form1Tests
 
     ' Clicks Button and answers each dialog that it opens with the next of Answers: True clicks
     ' the dialog's AcceptButton (Open, Save, or Yes), False its CancelButton (Cancel, or No).
-    ' An answer still left while a save runs is for the message box of one click on Abort.
+    ' An answer still left while a save runs is for the message box of one click on Abort. A
+    ' dialog that no answer is left for is accepted, and fails the test.
     Private Sub Click(ByVal Button As Button, ByVal ParamArray Answers() As Boolean)
         Dim Pending As New Queue(Of Boolean)(Answers)
+        Dim Unexpected As Integer = 0
         Dim AbortClicked As Boolean = False
         Dim Seen As Form = Nothing
         Using Answerer As New Timer With {.Interval = 50}
             AddHandler Answerer.Tick, _
                 Sub()
                     Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Main)
-                    If Pending.Count = 0 Then Return
                     If Dialog IsNot Nothing AndAlso Dialog Is Seen Then
                         ' Answered a tick after it was first seen: a dialog clicked earlier hangs.
-                        If Pending.Dequeue() Then Dialog.AcceptButton.PerformClick() Else Dialog.CancelButton.PerformClick()
+                        If Pending.Count = 0 Then Unexpected += 1
+                        If Pending.Count = 0 OrElse Pending.Dequeue() Then Dialog.AcceptButton.PerformClick() Else Dialog.CancelButton.PerformClick()
                         Dialog = Nothing
-                    ElseIf Dialog Is Nothing AndAlso Main.btAbort.Visible AndAlso Not AbortClicked Then
+                    ElseIf Dialog Is Nothing AndAlso Main.btAbort.Visible AndAlso Not AbortClicked AndAlso Pending.Count > 0 Then
                         ' Posted, as the timer does not tick again until this handler returns.
                         AbortClicked = True
                         Main.BeginInvoke(New MethodInvoker(AddressOf Main.btAbort.PerformClick))
@@ -54,6 +56,7 @@ Public Class Form1Tests
             Button.PerformClick()
         End Using
         Assert.Empty(Pending)
+        Assert.Equal(0, Unexpected)
     End Sub
 
     ' Saves a W x H picture whose pixel (x, y) has Colour(x, y), and opens it.
@@ -96,6 +99,12 @@ Public Class Form1Tests
         Assert.Equal(PictureBoxSizeMode.CenterImage, Main.pbMain.SizeMode)
         OpenPicture("wide.png", 321, 1, AddressOf Orange)
         Assert.Equal(PictureBoxSizeMode.Zoom, Main.pbMain.SizeMode)
+        ' A file that is not a picture is refused with a message, and the last picture stays.
+        File.WriteAllText(Path.Combine(Folder, "notes.txt"), "not a picture")
+        Main.OpenFileDialog1.FileName = "notes.txt"
+        Click(Main.btOpen, True, True)
+        Assert.Equal("wide", Main.tbFilename.Text)
+        Assert.Equal(321, Main.pbMain.Image.Width)
     End Sub
 
     <Fact>
@@ -116,6 +125,11 @@ Public Class Form1Tests
         Assert.Equal({"// Dimensions    : 8x4 pixels", "// Size          : 64 Bytes", "", _
                       "#include <avr/pgmspace.h>", "", "prog_uint16_t orange[0x20] PROGMEM ={", _
                       Row + "  // 0x0010 (16)", Row + "  // 0x0020 (32)", "};"}, Lines.Skip(3))
+        Assert.True(Main.btSave.Enabled AndAlso Main.btQuit.Visible AndAlso Not Main.btAbort.Visible)
+        ' An output that cannot be opened, here a folder of that name, gives one message and no crash.
+        File.Delete(Path.Combine(Folder, "orange.c"))
+        Directory.CreateDirectory(Path.Combine(Folder, "orange.c"))
+        Click(Main.btSave, True, True)
         Assert.True(Main.btSave.Enabled AndAlso Main.btQuit.Visible AndAlso Not Main.btAbort.Visible)
     End Sub
 
@@ -144,6 +158,11 @@ Public Class Form1Tests
     Public Sub SaveRawWritesTwoBytesAPixelHighByteFirst()
         OpenPicture("ramp.png", 256, 1, Function(x, y) Color.FromArgb(x, x, x))
         Main.rbRaw.Checked = True
+        ' An output that cannot be opened, here a folder of that name, gives one message and no crash.
+        Directory.CreateDirectory(Path.Combine(Folder, "ramp.raw"))
+        Click(Main.btSave, True, True)
+        Assert.True(Main.btSave.Enabled AndAlso Main.btQuit.Visible AndAlso Not Main.btAbort.Visible)
+        Directory.Delete(Path.Combine(Folder, "ramp.raw"))
         Click(Main.btSave, True)
         Dim Expected As New List(Of Byte)
         For v As Integer = 0 To 255
