@@ -135,7 +135,7 @@ Public Class Form1
             s = ""
             ' Walks the locked bytes one pixel at a time, taking 4 bytes per pixel in the order
             ' blue, green, red, then a fourth byte that is skipped.
-            For i = 0 To rgbValues.Length - 1 Step 2 * 2
+            For i = 0 To rgbValues.Length - 1 Step 4
                 If Not AbortFlag Then
                     R = CInt(rgbValues(i + 2))
                     G = CInt(rgbValues(i + 1))
@@ -150,7 +150,7 @@ Public Class Form1
                     s = s + "0x" + ToHex(NW, 4)
                     ' Maximum is the buffer length, so adding 4 per pixel reaches it exactly on
                     ' the last pixel.
-                    pbProgress.Value += 2 * 2
+                    pbProgress.Value += 4
                     ' Uses the offset before this pixel, so the label stays just below 100%.
                     lbProgress.Text = (i / rgbValues.Length).ToString("##0.0%")
                     s = s + ", "
@@ -159,8 +159,8 @@ Public Class Form1
                     If NBytes = 16 Then
                         ' (i + 4) / 4 is the number of pixels written so far. For example, after
                         ' the 16th pixel i is 60, so the line ends with "// 0x0010 (16)".
-                        s = s + "  // 0x" + ToHex((i + 2 * 2) / 2 / 2, 4) + _
-                            " (" + ((i + 2 * 2) / 2 / 2).ToString + ")"
+                        s = s + "  // 0x" + ToHex((i + 4) / 4, 4) + _
+                            " (" + ((i + 4) / 4).ToString + ")"
                         s = s + vbCrLf
                         Try
                             TargetFile.Write(s)
@@ -256,7 +256,7 @@ Public Class Form1
             Dim R As Integer
             Dim NW As UInt16
 
-            For i = 0 To rgbValues.Length - 1 Step 2 * 2
+            For i = 0 To rgbValues.Length - 1 Step 4
                 If Not AbortFlag Then
                     R = CInt(rgbValues(i + 2))
                     G = CInt(rgbValues(i + 1))
@@ -267,7 +267,7 @@ Public Class Form1
                     ' Writes the high byte first, then the low byte.
                     Print(TargetFile, Chr(NW >> 8))
                     Print(TargetFile, Chr(NW And 255))
-                    pbProgress.Value += 2 * 2
+                    pbProgress.Value += 4
                     lbProgress.Text = (i / rgbValues.Length).ToString("##0.0%")
                     Application.DoEvents()
                 End If
