@@ -137,9 +137,9 @@ Public Class Form1
             ' blue, green, red, then a fourth byte that is skipped.
             For i = 0 To rgbValues.Length - 1 Step 4
                 If Not AbortFlag Then
-                    R = CInt(rgbValues(i + 2))
-                    G = CInt(rgbValues(i + 1))
-                    B = CInt(rgbValues(i))
+                    R = rgbValues(i + 2)
+                    G = rgbValues(i + 1)
+                    B = rgbValues(i)
                     ' Packs the top 5 bits of red into bits 15-11, the top 6 of green into 10-5
                     ' and the top 5 of blue into 4-0. For example, R=255, G=128, B=64 gives 0xF800
                     ' + 0x0400 + 0x0008 = 0xFC08, and the largest possible sum is 0xFFFF, so it
@@ -258,9 +258,9 @@ Public Class Form1
 
             For i = 0 To rgbValues.Length - 1 Step 4
                 If Not AbortFlag Then
-                    R = CInt(rgbValues(i + 2))
-                    G = CInt(rgbValues(i + 1))
-                    B = CInt(rgbValues(i))
+                    R = rgbValues(i + 2)
+                    G = rgbValues(i + 1)
+                    B = rgbValues(i)
                     NW = (((R And &HF8) << 8) + _
                         ((G And &HFC) << 3) + _
                         ((B And &HF8) >> 3))
